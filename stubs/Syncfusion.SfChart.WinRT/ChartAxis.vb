@@ -43,8 +43,8 @@ Public Class ChartAxis
     Public Property MinorTickLineStyle As Style
     Public Property ShowTrackBallInfo As Boolean
     Public Property TrackBallLabelTemplate As DataTemplate
-    Public Property ShowGridLines As Boolean = True
-    Public Property EnableAutoIntervalOnZooming As Boolean = True
+    Public Property ShowGridLines As Boolean
+    Public Property EnableAutoIntervalOnZooming As Boolean
     Public Property LabelTemplate As DataTemplate
     Public ReadOnly Property CustomLabels As New ObservableCollection(Of ChartAxisLabel)()
     Public ReadOnly Property IsLogarithmic As Boolean

@@ -20,7 +20,7 @@ Public Class ChartSeriesBase
     Public Property ShowTooltip As Boolean
     Public Property ListenPropertyChange As Boolean
     Public ReadOnly Property Adornments As New ObservableCollection(Of ChartAdornment)()
-    Public Property IsSeriesVisible As Boolean = True
+    Public Property IsSeriesVisible As Boolean
     Public Property Palette As ChartColorPalette
     Public Property ItemsSource As IEnumerable
 End Class
