@@ -55,6 +55,20 @@ Public Class XamlTypeInfoProviderTests
         Assert.True(chartType.ContentProperty.Type.IsCollection)
         Assert.Equal("Syncfusion.UI.Xaml.Charts.ChartSeries", chartType.ContentProperty.Type.ItemType.FullName)
         Assert.Equal("Syncfusion.UI.Xaml.Charts.ChartBase", chartType.BaseType.FullName)
+        ' The members that MainPage.xaml sets on the chart and its series, asked for as the framework does.
+        For Each axisName In {"PrimaryAxis", "SecondaryAxis"}
+            Dim axis As IXamlMember = chartType.GetMember(axisName)
+            Assert.Equal("Syncfusion.UI.Xaml.Charts.SfChart", axis.TargetType.FullName)
+            Assert.Equal("Syncfusion.UI.Xaml.Charts.ChartAxis", axis.Type.FullName)
+        Next
+        Dim seriesType As IXamlType = _provider.GetXamlTypeByName("Syncfusion.UI.Xaml.Charts.StackingColumnSeries")
+        Dim series As Object = seriesType.ActivateInstance()
+        For Each pathName In {"XBindingPath", "YBindingPath"}
+            Dim path As IXamlMember = seriesType.GetMember(pathName)
+            path.SetValue(series, pathName)
+            Assert.Equal("Syncfusion.UI.Xaml.Charts.StackingColumnSeries", path.TargetType.FullName)
+            Assert.Equal(pathName, CStr(path.GetValue(series)))
+        Next
     End Sub
 
     <Fact>

@@ -659,6 +659,46 @@ Namespace Test_XamlTypeInfo
             e.ItemsSource = DirectCast(Value, System.Collections.IEnumerable)
         End Sub
 
+        Private Function get_54_SfChart_PrimaryAxis(ByVal instance As Object) As Object
+            Dim e As Syncfusion.UI.Xaml.Charts.SfChart = DirectCast(instance, Syncfusion.UI.Xaml.Charts.SfChart)
+            Return e.PrimaryAxis
+        End Function
+
+        Private Sub set_54_SfChart_PrimaryAxis(ByVal instance As Object, ByVal Value As Object)
+            Dim e As Syncfusion.UI.Xaml.Charts.SfChart = DirectCast(instance, Syncfusion.UI.Xaml.Charts.SfChart)
+            e.PrimaryAxis = CType(Value, Syncfusion.UI.Xaml.Charts.ChartAxis)
+        End Sub
+
+        Private Function get_55_SfChart_SecondaryAxis(ByVal instance As Object) As Object
+            Dim e As Syncfusion.UI.Xaml.Charts.SfChart = DirectCast(instance, Syncfusion.UI.Xaml.Charts.SfChart)
+            Return e.SecondaryAxis
+        End Function
+
+        Private Sub set_55_SfChart_SecondaryAxis(ByVal instance As Object, ByVal Value As Object)
+            Dim e As Syncfusion.UI.Xaml.Charts.SfChart = DirectCast(instance, Syncfusion.UI.Xaml.Charts.SfChart)
+            e.SecondaryAxis = CType(Value, Syncfusion.UI.Xaml.Charts.ChartAxis)
+        End Sub
+
+        Private Function get_56_StackingColumnSeries_XBindingPath(ByVal instance As Object) As Object
+            Dim e As Syncfusion.UI.Xaml.Charts.StackingColumnSeries = DirectCast(instance, Syncfusion.UI.Xaml.Charts.StackingColumnSeries)
+            Return e.XBindingPath
+        End Function
+
+        Private Sub set_56_StackingColumnSeries_XBindingPath(ByVal instance As Object, ByVal Value As Object)
+            Dim e As Syncfusion.UI.Xaml.Charts.StackingColumnSeries = DirectCast(instance, Syncfusion.UI.Xaml.Charts.StackingColumnSeries)
+            e.XBindingPath = CType(Value, String)
+        End Sub
+
+        Private Function get_57_StackingColumnSeries_YBindingPath(ByVal instance As Object) As Object
+            Dim e As Syncfusion.UI.Xaml.Charts.StackingColumnSeries = DirectCast(instance, Syncfusion.UI.Xaml.Charts.StackingColumnSeries)
+            Return e.YBindingPath
+        End Function
+
+        Private Sub set_57_StackingColumnSeries_YBindingPath(ByVal instance As Object, ByVal Value As Object)
+            Dim e As Syncfusion.UI.Xaml.Charts.StackingColumnSeries = DirectCast(instance, Syncfusion.UI.Xaml.Charts.StackingColumnSeries)
+            e.YBindingPath = CType(Value, String)
+        End Sub
+
         ' Each Case is one accessor pair above, under the full name of the type it casts to, a dot and
         ' the member's name.
         Private Function CreateXamlMember(ByVal longMemberName As String) As IXamlMember
@@ -772,6 +812,14 @@ Namespace Test_XamlTypeInfo
                     xamlMember = New XamlMember(Me, longMemberName, AddressOf get_52_ChartSeriesBase_Palette, AddressOf set_52_ChartSeriesBase_Palette)
                 Case "Syncfusion.UI.Xaml.Charts.ChartSeriesBase.ItemsSource"
                     xamlMember = New XamlMember(Me, longMemberName, AddressOf get_53_ChartSeriesBase_ItemsSource, AddressOf set_53_ChartSeriesBase_ItemsSource)
+                Case "Syncfusion.UI.Xaml.Charts.SfChart.PrimaryAxis"
+                    xamlMember = New XamlMember(Me, longMemberName, AddressOf get_54_SfChart_PrimaryAxis, AddressOf set_54_SfChart_PrimaryAxis)
+                Case "Syncfusion.UI.Xaml.Charts.SfChart.SecondaryAxis"
+                    xamlMember = New XamlMember(Me, longMemberName, AddressOf get_55_SfChart_SecondaryAxis, AddressOf set_55_SfChart_SecondaryAxis)
+                Case "Syncfusion.UI.Xaml.Charts.StackingColumnSeries.XBindingPath"
+                    xamlMember = New XamlMember(Me, longMemberName, AddressOf get_56_StackingColumnSeries_XBindingPath, AddressOf set_56_StackingColumnSeries_XBindingPath)
+                Case "Syncfusion.UI.Xaml.Charts.StackingColumnSeries.YBindingPath"
+                    xamlMember = New XamlMember(Me, longMemberName, AddressOf get_57_StackingColumnSeries_YBindingPath, AddressOf set_57_StackingColumnSeries_YBindingPath)
                 Case "Syncfusion.UI.Xaml.Charts.ChartColumnDefinition.BorderStroke"
                     xamlMember = New XamlMember(Me, longMemberName, Nothing, AddressOf set_110_ChartColumnDefinition_BorderStroke)
                 Case "Syncfusion.UI.Xaml.Charts.ChartBase.RowDefinitions"
