@@ -82,6 +82,10 @@ Public Class XamlTypeInfoProviderTests
         Assert.Equal("dd/MM", CStr(labelFormat.GetValue(axis)))
         Assert.Equal("Syncfusion.UI.Xaml.Charts.ChartAxis", labelFormat.TargetType.FullName)
         Assert.Equal("String", labelFormat.Type.FullName)
+        ' An enum value is written from its attribute text, in any case, as the framework parses it.
+        Dim labelsPosition As IXamlMember = axisType.GetMember("LabelsPosition")
+        labelsPosition.SetValue(axis, labelsPosition.Type.CreateFromString("inside"))
+        Assert.Equal(AxisElementPosition.Inside, labelsPosition.GetValue(axis))
     End Sub
 
     <Fact>

@@ -1168,7 +1168,7 @@ Namespace Test_XamlTypeInfo
 
         Public Function CreateFromString(ByVal input As String) As Object Implements IXamlType.CreateFromString
             If _underlyingType.IsEnum Then
-                Return [Enum].Parse(_underlyingType, input)
+                Return [Enum].Parse(_underlyingType, input, True)
             End If
             Throw New NotImplementedException()
         End Function
