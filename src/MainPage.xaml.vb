@@ -17,7 +17,6 @@ Public NotInheritable Class MainPage
     ''' </summary>
     Protected Overrides Sub OnNavigatedTo(e As NavigationEventArgs)
         Dim colViewModel As New ColumnChartViewModel()
-        Dim iDate As Date = New Date(2002, 5, 1)
 
         ' Dates feed the DateTimeAxis, whose dd/MM format labels this column 12/02.
         colViewModel.InternodeUsage.Add(New InternodeUsage() With {.iDate = New Date(2014, 2, 12), .iTotal = 0.45, .iUp = 0.1, .iDown = 4.5})
